@@ -104,18 +104,24 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
         Dim FSO As System.Security.AccessControl.FileSystemSecurity = IO.File.GetAccessControl(Application.StartupPath & "\Data\")
         FSO.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule(Environment.UserName, System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
         IO.File.SetAccessControl(Application.StartupPath & "\Data\", FSO)
+        Catch ex As PlatformNotSupportedException
+        End Try
 
 
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
+        Try
         Dim FSO As System.Security.AccessControl.FileSystemSecurity = IO.File.GetAccessControl(Application.StartupPath & "\Data\")
         FSO.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(Environment.UserName, System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
         IO.File.SetAccessControl(Application.StartupPath & "\Data\", FSO)
+        Catch ex As PlatformNotSupportedException
+        End Try
 
         Dim MyStream As New System.IO.StreamReader(Application.StartupPath & "\Data\" & "\item.dll")
         Do While MyStream.Peek > -1
