@@ -7,8 +7,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
@@ -18,116 +16,107 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property BG_active() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BG_active", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BG_active")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BG_normal() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BG_normal", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BG_normal")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BM_active() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BM_active", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BM_active")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BM_normal() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BM_normal", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BM_normal")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BO_active() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BO_active", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BO_active")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BO_normal() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("BO_normal", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BO_normal")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property save() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("save", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("save")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property clear() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("clear", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("clear")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property key() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("key", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("key")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property manage() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("manage", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("manage")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _109_AllAnnotations_Default_24x24_72() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_109_AllAnnotations_Default_24x24_72", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("_109_AllAnnotations_Default_24x24_72")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property _109_AllAnnotations_Error_24x24_72() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("_109_AllAnnotations_Error_24x24_72", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("_109_AllAnnotations_Error_24x24_72")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property headesredt1() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("headesredt1", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("headesredt1")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property headeredt() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("headeredt", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("headeredt")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property side() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("side", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("side")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
