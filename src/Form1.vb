@@ -136,6 +136,10 @@ Public Class Form1
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
 
+        If lsbData.SelectedIndex < 0 Then
+            MessageBox.Show("Can not select data or no data", "Wrong", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         rtxfname.Text = ""
         rtxmail.Text = ""
         rtxname.Text = ""

@@ -210,6 +210,8 @@ Public Class HardPassTests
         Next
         Dim main = OpenForm1()
         Click(main.PictureBox5)
+        Assert.Equal({"Wrong"}, Answering(Sub() Click(main.Button6)))
+        Assert.Equal(10, IO.Directory.GetFiles(DataPath, "*.dhp").Length)
         main.lsbData.SelectedIndex = 0
         Click(main.Button6)
         Assert.Equal({"mail"}, main.lsbData.Items.Cast(Of String)())
