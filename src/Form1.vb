@@ -100,7 +100,11 @@ Public Class Form1
 
 
     Private Sub rtxweb_Click(sender As System.Object, e As System.EventArgs) Handles rtxweb.Click
-        System.Diagnostics.Process.Start(rtxweb.Text)
+        Dim site As Uri = Nothing
+        If Not Uri.TryCreate(rtxweb.Text, UriKind.Absolute, site) Then Uri.TryCreate("http://" & rtxweb.Text, UriKind.Absolute, site)
+        If site IsNot Nothing AndAlso (site.Scheme = Uri.UriSchemeHttp OrElse site.Scheme = Uri.UriSchemeHttps) Then
+            System.Diagnostics.Process.Start(site.AbsoluteUri)
+        End If
     End Sub
 
     Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

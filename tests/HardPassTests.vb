@@ -221,6 +221,16 @@ Public Class HardPassTests
     End Sub
 
     <Fact>
+    Public Sub WebSiteFieldStartsNothingButAWebAddress()
+        Dim main = OpenForm1()
+        Click(main.PictureBox5)
+        For Each notAWebSite In {"", IO.Path.Combine(DataPath, "item.dll")}
+            main.rtxweb.Text = notAWebSite
+            Click(main.rtxweb)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AboutNamesTheProgram()
         Dim main = OpenOptions()
         Assert.Equal({"About : Almetro Hard Pass v 2.0"}, Answering(Sub() Click(main.Button8)))
