@@ -3,6 +3,8 @@ Public Class frmAdd
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text = "" Then
             MessageBox.Show("Please enter a name.", "Wrong", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        ElseIf Form1.lsbData.Items.Contains(TextBox1.Text) Then
+            MessageBox.Show("This name is already saved.", "Wrong", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             IO.File.WriteAllText(Application.StartupPath & "\Data\" & TextBox1.Text & "fname.dhp", TextBox2.Text, System.Text.Encoding.Default)
             IO.File.WriteAllText(Application.StartupPath & "\Data\" & TextBox1.Text & "laname.dhp", TextBox3.Text, System.Text.Encoding.Default)

@@ -193,6 +193,11 @@ Public Class HardPassTests
         add.TextBox6.Text = "http://bank.example"
         Click(add.Button1)
         Assert.True(add.IsDisposed)
+        Click(main.Button5)
+        add = App.MyProject.Forms.frmAdd
+        add.TextBox1.Text = "bank"
+        add.TextBox4.Text = "pw2"
+        Assert.Equal({"Wrong"}, Answering(Sub() Click(add.Button1)))
         Assert.Equal({"bank"}, IO.File.ReadAllLines(IO.Path.Combine(DataPath, "item.dll")))
         main.lsbData.SelectedIndex = 0
         Click(main.lsbData)
