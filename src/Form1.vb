@@ -45,13 +45,9 @@ Public Class Form1
 
         Dim pass
 
-        Dim sInt1, sInt2, icur
+        Dim sInt1
 
-        icur = GLOS
-
-        sInt1 = Len(icur)
-
-        sInt2 = NUM
+        sInt1 = Len(GLOS)
 
         Dim I, i1
 
@@ -59,12 +55,12 @@ Public Class Form1
 
         pass = ""
 
-        For I = 1 To sInt2
+        For I = 1 To NUM
 
 
             i1 = Int(sInt1 * SecureRnd() + 1)
 
-            pass = pass & Mid(icur, i1, 1)
+            pass = pass & Mid(GLOS, i1, 1)
 
         Next I
 
@@ -218,18 +214,16 @@ Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ListBox1.Items.Clear()
         GLOS = rtxview.Text
-        NUM = Convert.ToInt32(NumericUpDown1.Value)
-        PAS = Convert.ToInt32(NumericUpDown2.Value)
+        NUM = NumericUpDown1.Value
+        PAS = NumericUpDown2.Value
         Do Until ListBox1.Items.Count >= PAS
-            Dim pw As String
-            pw = makrpw()
-            ListBox1.Items.Add(pw)
+            ListBox1.Items.Add(makrpw())
         Loop
         If NumericUpDown1.Value <= 10 Then
-            ProgressBar1.Value = Convert.ToInt32(NumericUpDown1.Value)
+            ProgressBar1.Value = NumericUpDown1.Value
             lblStatus.Text = "Status : Bad Passwords"
         Else
-            ProgressBar1.Value = Convert.ToInt32(NumericUpDown1.Value)
+            ProgressBar1.Value = NumericUpDown1.Value
             lblStatus.Text = "Status : Good Passwords"
         End If
         If NumericUpDown1.Value >= 70 Then
@@ -290,7 +284,6 @@ Public Class Form1
         Sfd.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
 
         If Sfd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim Str_SavedAs As String = Sfd.FileName
             Dim MyStream As New System.IO.StreamWriter(Sfd.FileName)
             Dim iCounter2 As Integer
             For iCounter2 = 0 To ListBox1.Items.Count - 1
