@@ -31,7 +31,7 @@ Public Class Form1
 
     
 
-    Dim NUM As Integer, PAS As Integer, GLOS
+    Dim PasswordLength As Integer, PasswordCount As Integer, PasswordChars
 
     Private Shared ReadOnly PwRng As System.Security.Cryptography.RandomNumberGenerator = System.Security.Cryptography.RandomNumberGenerator.Create()
 
@@ -41,30 +41,30 @@ Public Class Form1
         Return BitConverter.ToUInt32(buf, 0) / 4294967296.0
     End Function
 
-    Function makrpw()
+    Function MakePassword()
 
         Dim pass
 
-        Dim sInt1
+        Dim charCount
 
-        sInt1 = Len(GLOS)
+        charCount = Len(PasswordChars)
 
-        Dim I, i1
+        Dim I, charIndex
 
         Randomize()
 
         pass = ""
 
-        For I = 1 To NUM
+        For I = 1 To PasswordLength
 
 
-            i1 = Int(sInt1 * SecureRnd() + 1)
+            charIndex = Int(charCount * SecureRnd() + 1)
 
-            pass = pass & Mid(GLOS, i1, 1)
+            pass = pass & Mid(PasswordChars, charIndex, 1)
 
         Next I
 
-        makrpw = pass
+        MakePassword = pass
 
     End Function
 
@@ -213,11 +213,11 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ListBox1.Items.Clear()
-        GLOS = rtxview.Text
-        NUM = NumericUpDown1.Value
-        PAS = NumericUpDown2.Value
-        Do Until ListBox1.Items.Count >= PAS
-            ListBox1.Items.Add(makrpw())
+        PasswordChars = rtxview.Text
+        PasswordLength = NumericUpDown1.Value
+        PasswordCount = NumericUpDown2.Value
+        Do Until ListBox1.Items.Count >= PasswordCount
+            ListBox1.Items.Add(MakePassword())
         Loop
         If NumericUpDown1.Value <= 10 Then
             ProgressBar1.Value = NumericUpDown1.Value
